@@ -34,16 +34,17 @@ Public Class CalculatorMainWindowTests
         End Using
     End Function
 
-    ' Presses the button and closes the message box it opens; returns how many boxes were closed.
-    Private Function ClickAndCloseMessage(ByVal button As Button) As Integer
-        Dim closed As Integer = 0
+    ' Presses the button and closes the message box it opens; returns the message (Nothing if none
+    ' opened), read from the text field of Mono's message box form.
+    Private Function ClickAndCloseMessage(ByVal button As Button) As String
+        Dim message As String = Nothing
         Dim closer As New System.Windows.Forms.Timer
         closer.Interval = 200
         AddHandler closer.Tick, Sub()
                                     For Each form As Form In Application.OpenForms
                                         If form.Modal Then
+                                            message = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
                                             form.Close()
-                                            closed += 1
                                             Exit For
                                         End If
                                     Next
@@ -51,7 +52,7 @@ Public Class CalculatorMainWindowTests
         closer.Start()
         button.PerformClick()
         closer.Stop()
-        Return closed
+        Return message
     End Function
 
     <Fact>
@@ -204,8 +205,9 @@ Public Class CalculatorMainWindowTests
         Dim fairCall As String = Window.LBFairCall.Text
 
         Window.TBCallsPrice.Text = callsPrice
-        Assert.Equal(1, ClickAndCloseMessage(Window.BCalculate))
-        Assert.Equal(1, ClickAndCloseMessage(Window.BTBlackScholes))
+        Const Message As String = "Please enter positive numeric values only and make sure no fields are empty!"
+        Assert.Equal(Message, ClickAndCloseMessage(Window.BCalculate))
+        Assert.Equal(Message, ClickAndCloseMessage(Window.BTBlackScholes))
         Assert.Equal(invested, Window.LBInvested.Text)
         Assert.Equal(fairCall, Window.LBFairCall.Text)
     End Sub
