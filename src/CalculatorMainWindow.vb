@@ -327,12 +327,10 @@ Public Class CalculatorMainWindow
     End Sub
 
     Private Sub BTAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTAbout.Click
-        Dim FF As New AboutBox1
         AboutBox1.Show()
     End Sub
 
     Private Sub BTNews_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNews.Click
-        Dim FF As New NewsBox
         NewsBox.Show()
     End Sub
 
