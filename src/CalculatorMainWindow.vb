@@ -451,8 +451,8 @@ Public Class CalculatorMainWindow
 
         Loop
 
-        ' 150 is DisplayHeight / 2, the same baseline the curve uses for zero profit.
-        g.DrawLine(NeutralPen, 0, (150 + YOffset), 800, (150 + YOffset))
+        ' The zero line sits on the same baseline the curve uses for zero profit.
+        g.DrawLine(NeutralPen, 0, CSng(DisplayHeight / 2 + YOffset), CSng(DisplayWidth), CSng(DisplayHeight / 2 + YOffset))
 
         Return True
 
