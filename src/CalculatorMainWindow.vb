@@ -46,7 +46,7 @@ Public Class CalculatorMainWindow
 
     Private Sub CalculatorMainWindow_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        'Hier werden initiale Werte gesetzt, die man später für schnellere Tests in dieser Opstiouns-Kombination nicht ständig neu eingeben muss.
+        'Hier werden initiale Werte gesetzt, die man später für schnellere Tests in dieser Options-Kombination nicht ständig neu eingeben muss.
         TBActualMarketValue.Text = 15.0
         TBExpectedMarketValue.Text = 24.0
         TBCallsNumberBought.Text = 1000
